@@ -194,7 +194,7 @@ Public Class MLRanking
 
                 Dim ß As New PESLib.Player.Player(Verein)
 
-                Dim Name As New PESLib.Player.PlayerName
+                Dim Name As New PESLib.Player.PlayerName(ß)
 
                 If Name.Name = "" Then
                     ListBoxTeams.Items.Add("unnamed")
