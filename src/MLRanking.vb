@@ -239,7 +239,7 @@ Public Class MLRanking
                 My.Computer.FileSystem.CopyFile(TextBoxPfad_11.Text.ToString, Application.StartupPath & "/temp/unnamed_32.bin")
 
                 Dim myprocess As New Process()
-                myprocess.StartInfo.WorkingDirectory = Application.StartupPath & ".\temp\"
+                myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
                 myprocess.StartInfo.FileName = "zlibtool.exe"
                 myprocess.StartInfo.Arguments = "unnamed_32.bin -d"
                 myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -250,7 +250,7 @@ Public Class MLRanking
                 myprocess.Close()
 
                 '################################################################################################################################################################
-                Dim unnamed_32 As New BinaryReader(File.Open(Application.StartupPath & "\temp\unnamed_32.bin.unzlib", FileMode.Open))
+                Dim unnamed_32 As New BinaryReader(File.Open(Application.StartupPath & "/temp/unnamed_32.bin.unzlib", FileMode.Open))
 
                 unnamed_32.BaseStream.Position = 20
                 TextBoxOffset14.Text = unnamed_32.ReadByte
@@ -310,7 +310,7 @@ Public Class MLRanking
                 My.Computer.FileSystem.CopyFile(TextBoxPfad_1973.Text.ToString, Application.StartupPath & "/temp/unnamed_1973.bin")
 
                 Dim Myprocess As New Process()
-                Myprocess.StartInfo.WorkingDirectory = Application.StartupPath & ".\temp\"
+                Myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
                 Myprocess.StartInfo.FileName = "zlibtool.exe"
                 Myprocess.StartInfo.Arguments = "unnamed_1973.bin -d"
                 Myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -319,7 +319,7 @@ Public Class MLRanking
                 Myprocess.Close()
 
                 '################################################################################################################################################################
-                Dim unnamed_1973 As New BinaryReader(File.Open(Application.StartupPath & "\temp\unnamed_1973.bin.unzlib", FileMode.Open))
+                Dim unnamed_1973 As New BinaryReader(File.Open(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib", FileMode.Open))
 
                 unnamed_1973.BaseStream.Position = 20
                 TextBoxOffset14.Text = unnamed_1973.ReadByte
@@ -451,7 +451,7 @@ Public Class MLRanking
         unnamed_32.Close()
 
         Dim myprocess As New Process()
-        myprocess.StartInfo.WorkingDirectory = Application.StartupPath & ".\Temp\"
+        myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
         myprocess.StartInfo.FileName = "zlibtool.exe"
         myprocess.StartInfo.Arguments = "unnamed_32.bin.unzlib"
         myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -459,15 +459,15 @@ Public Class MLRanking
         myprocess.WaitForExit()
         myprocess.Close()
 
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "./Temp/unnamed_32.bin")
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "./Temp/unnamed_32.bin.unzlib")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_32.bin")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_32.bin.unzlib")
         ' Packing writes the result as unnamed_32.bin.unzlib.zlib. Both temp inputs are deleted
         ' first so the rename to unnamed_32.bin does not collide with an existing file.
-        My.Computer.FileSystem.RenameFile(Application.StartupPath & "./Temp/unnamed_32.bin.unzlib.zlib", "unnamed_32.bin")
+        My.Computer.FileSystem.RenameFile(Application.StartupPath & "/temp/unnamed_32.bin.unzlib.zlib", "unnamed_32.bin")
         ' MoveFile does not overwrite, so the selected original is deleted before the packed copy
         ' is moved into its place.
         My.Computer.FileSystem.DeleteFile(TextBoxPfad_11.Text.ToString)
-        My.Computer.FileSystem.MoveFile(Application.StartupPath & "./Temp/unnamed_32.bin", TextBoxPfad_11.Text.ToString)
+        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_32.bin", TextBoxPfad_11.Text.ToString)
         MessageBox.Show("Rankings ready :-)", "Done...", MessageBoxButtons.OK)
     End Sub
 
@@ -493,7 +493,7 @@ Public Class MLRanking
         unnamed_1973.Close()
 
         Dim myprocess As New Process()
-        myprocess.StartInfo.WorkingDirectory = Application.StartupPath & ".\Temp\"
+        myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
         myprocess.StartInfo.FileName = "zlibtool.exe"
         myprocess.StartInfo.Arguments = "unnamed_1973.bin.unzlib"
         myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -501,13 +501,13 @@ Public Class MLRanking
         myprocess.WaitForExit()
         myprocess.Close()
 
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "./Temp/unnamed_1973.bin")
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "./Temp/unnamed_1973.bin.unzlib")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_1973.bin")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib")
         ' Same order as for unnamed_32: clear the temp inputs, rename the packed output, delete
         ' the original, then move.
-        My.Computer.FileSystem.RenameFile(Application.StartupPath & "./Temp/unnamed_1973.bin.unzlib.zlib", "unnamed_1973.bin")
+        My.Computer.FileSystem.RenameFile(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib.zlib", "unnamed_1973.bin")
         My.Computer.FileSystem.DeleteFile(TextBoxPfad_1973.Text.ToString)
-        My.Computer.FileSystem.MoveFile(Application.StartupPath & "./Temp/unnamed_1973.bin", TextBoxPfad_1973.Text.ToString)
+        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_1973.bin", TextBoxPfad_1973.Text.ToString)
         MessageBox.Show("Rankings ready :-)", "Done...", MessageBoxButtons.OK)
     End Sub
 
