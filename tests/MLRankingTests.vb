@@ -160,13 +160,13 @@ Public Class MLRankingTests
     <Fact>
     Public Sub SaveUnnamed32WritesEntriesUpTo268()
         Dim saved = SaveChanged(Function(w) w.CheckBox11, Function(w) w.CheckBox12, Function(w) w.ButtonSave_11, "unnamed_32.bin", 1950)
-        Assert.Equal({300 Mod 256, 340 Mod 256}, {saved(1950 + 300 * 16), saved(1950 + 340 * 16)})
+        Assert.Equal({CByte(300 Mod 256), CByte(340 Mod 256)}, {saved(1950 + 300 * 16), saved(1950 + 340 * 16)})
     End Sub
 
     <Fact>
     Public Sub SaveUnnamed1973WritesEntriesUpTo340()
         Dim saved = SaveChanged(Function(w) w.CheckBox1973, Function(w) w.CheckBox13, Function(w) w.ButtonSave_1973, "unnamed_1973.bin", 1918)
-        Assert.Equal({1, 2}, {saved(1918 + 300 * 16), saved(1918 + 340 * 16)})
+        Assert.Equal({CByte(1), CByte(2)}, {saved(1918 + 300 * 16), saved(1918 + 340 * 16)})
     End Sub
 End Class
 
