@@ -2,7 +2,7 @@
 ''' Drives the program as a person would, each run on a thread of its own, and makes its files.
 ''' </summary>
 Module Drive
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "mlranking-tests")
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "mlranking-tests")
 
     ''' <summary>
     ''' Runs body on a new thread with its own message queue, and rethrows what it threw.
@@ -10,12 +10,12 @@ Module Drive
     Public Sub OnOwnThread(ByVal body As Action)
         Dim failure As Exception = Nothing
         Dim worker As New Threading.Thread(Sub()
-                                     Try
-                                         body()
-                                     Catch ex As Exception
-                                         failure = ex
-                                     End Try
-                                 End Sub)
+                                               Try
+                                                   body()
+                                               Catch ex As Exception
+                                                   failure = ex
+                                               End Try
+                                           End Sub)
         worker.SetApartmentState(Threading.ApartmentState.STA)
         worker.Start()
         worker.Join()
@@ -80,13 +80,6 @@ Module Drive
             pack.Write(data, 0, data.Length)
         End Using
         Return Write(name, packed.ToArray)
-    End Function
-
-    Public Function Unpack(ByVal file As String) As Byte()
-        Using unpacked As New MemoryStream, input As New InflaterInputStream(System.IO.File.OpenRead(file))
-            input.CopyTo(unpacked)
-            Return unpacked.ToArray
-        End Using
     End Function
 
     Private Function Write(ByVal name As String, ByVal data As Byte()) As String

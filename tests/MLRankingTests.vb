@@ -150,7 +150,10 @@ Public Class MLRankingTests
                             Dim answered = Answer("")
                             save(window).PerformClick()
                             Assert.Equal("Done...", Assert.Single(answered).Text)
-                            saved = Unpack(picked)
+                            Using unpacked As New MemoryStream, input As New InflaterInputStream(File.OpenRead(picked))
+                                input.CopyTo(unpacked)
+                                saved = unpacked.ToArray
+                            End Using
                         End Using
                     End Sub)
         Assert.Equal(99, saved(start + 3 * 16))
