@@ -206,10 +206,9 @@ Public Class MLRanking
                 getData.name = Name.Name
                 _ListOfPlayers.Add(getData)
 
-
-                System.Threading.Interlocked.Increment(i)
-
             Next
+        Else
+            Exit Sub
         End If
 
 
@@ -280,6 +279,10 @@ Public Class MLRanking
                 Next
                 unnamed_32.Close()
 
+            Else
+                GroupBoxSettings.Enabled = False
+                CheckBox12.Checked = False
+                Exit Sub
             End If
 
         End If
@@ -345,13 +348,16 @@ Public Class MLRanking
                 Next
                 unnamed_1973.Close()
 
+            Else
+                GroupBoxSettings.Enabled = False
+                CheckBox13.Checked = False
+                Exit Sub
             End If
 
         End If
         TextBoxRanking.Enabled = True
         GroupBoxSettings.Enabled = True
-        ' This needs at least one team in the list. An empty list, for example after the first
-        ' dialog was cancelled, throws here.
+        ' A cancelled dialog has left the handler above, so both lists are filled here.
         ListBoxTeams.SelectedIndex = 0
         ButtonAccept.Enabled = True
 
@@ -359,9 +365,9 @@ Public Class MLRanking
     End Sub
 
     Private Sub ListBoxTeams_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxTeams.SelectedIndexChanged
-        ' Team index i is taken to match ranking entry i. The ranking list must be filled at least
-        ' as far as the selected team index.
-        ListBoxRanking.SelectedIndex = ListBoxTeams.SelectedIndex
+        ' Team index i is taken to match ranking entry i. A team past the ranking list, as after a
+        ' cancelled ranking dialog, selects no ranking.
+        If ListBoxTeams.SelectedIndex < ListBoxRanking.Items.Count Then ListBoxRanking.SelectedIndex = ListBoxTeams.SelectedIndex
     End Sub
 
     Private Sub ListBoxRanking_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxRanking.SelectedIndexChanged
@@ -384,7 +390,7 @@ Public Class MLRanking
 
     Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
         ' Only one save file type can be chosen at a time, and Open is available only while one is
-        ' checked.
+        ' checked. Clearing one locks Settings and clears its DLC box until the next open.
         If CheckBox11.Checked = True Then
             CheckBox1973.Enabled = False
             OpenToolStripMenuItem.Enabled = True
@@ -392,6 +398,8 @@ Public Class MLRanking
         ElseIf CheckBox11.Checked = False Then
             CheckBox1973.Enabled = True
             OpenToolStripMenuItem.Enabled = False
+            GroupBoxSettings.Enabled = False
+            CheckBox12.Checked = False
 
         End If
     End Sub
@@ -404,6 +412,8 @@ Public Class MLRanking
         ElseIf CheckBox1973.Checked = False Then
             CheckBox11.Enabled = True
             OpenToolStripMenuItem.Enabled = False
+            GroupBoxSettings.Enabled = False
+            CheckBox13.Checked = False
 
         End If
     End Sub
@@ -425,30 +435,30 @@ Public Class MLRanking
     End Sub
 
     Private Sub ButtonSave_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave_11.Click
-        Dim unnamed_32 As New BinaryWriter(File.Open(Application.StartupPath & "/temp/unnamed_32.bin.unzlib", FileMode.Open))
-        Dim i As Int32
-        Dim a As Int32
-        ' Only list entries 0 to 268 are written back. Entries 269 to 340 keep the bytes they
-        ' already had in the unpacked file.
-        For i = 0 To 268
-            ListBoxRanking.SetSelected(i, True)
-            ' The loop before this selects index i, so this loop runs exactly once with a equal to
-            ' i.
-            For a = ListBoxRanking.SelectedIndex To ListBoxRanking.SelectedIndex
-                ' The position is rebuilt from TextBoxOffsetRangPOS.Text, so the save relies on
-                ' that box still holding the value computed when the file was opened.
-                unnamed_32.BaseStream.Position = TextBoxOffsetRangPOS.Text + (a * 16)
-                ' CByte throws if the text is not a number or lies outside 0 to 255.
-                ' TextBoxRanking allows three characters, so a value such as 300 is accepted at
-                ' first and only fails here.
-                Dim tz = CByte(ListBoxRanking.Text)
-                unnamed_32.Write(tz)
+        Using unnamed_32 As New BinaryWriter(File.Open(Application.StartupPath & "/temp/unnamed_32.bin.unzlib", FileMode.Open))
+            Dim i As Int32
+            Dim a As Int32
+            ' Only list entries 0 to 268 are written back. Entries 269 to 340 keep the bytes they
+            ' already had in the unpacked file.
+            For i = 0 To 268
+                ListBoxRanking.SetSelected(i, True)
+                ' The loop before this selects index i, so this loop runs exactly once with a equal to
+                ' i.
+                For a = ListBoxRanking.SelectedIndex To ListBoxRanking.SelectedIndex
+                    ' The position is rebuilt from TextBoxOffsetRangPOS.Text, so the save relies on
+                    ' that box still holding the value computed when the file was opened.
+                    unnamed_32.BaseStream.Position = TextBoxOffsetRangPOS.Text + (a * 16)
+                    ' CByte throws if the text is not a number or lies outside 0 to 255.
+                    ' TextBoxRanking allows three characters, so a value such as 300 is accepted at
+                    ' first and only fails here.
+                    Dim tz = CByte(ListBoxRanking.Text)
+                    unnamed_32.Write(tz)
+                Next
             Next
-        Next
 
-        ' The writer must be closed before zlibtool runs, so the changed bytes are on disk and the
-        ' file is no longer held open.
-        unnamed_32.Close()
+            ' The writer must be closed before zlibtool runs, so the changed bytes are on disk and the
+            ' file is no longer held open.
+        End Using
 
         Dim myprocess As New Process()
         myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
@@ -468,29 +478,32 @@ Public Class MLRanking
         ' is moved into its place.
         My.Computer.FileSystem.DeleteFile(TextBoxPfad_11.Text.ToString)
         My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_32.bin", TextBoxPfad_11.Text.ToString)
+        ' The temp copy is used up, so a further save needs a new open.
+        GroupBoxSettings.Enabled = False
+        CheckBox12.Checked = False
         MessageBox.Show("Rankings ready :-)", "Done...", MessageBoxButtons.OK)
     End Sub
 
     Private Sub ButtonAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccept.Click
         ' The item is stored as the typed string and is not checked until a save converts it with
         ' CByte.
-        ListBoxRanking.Items.Item(ListBoxRanking.SelectedIndex) = TextBoxRanking.Text
+        If ListBoxRanking.SelectedIndex >= 0 Then ListBoxRanking.Items.Item(ListBoxRanking.SelectedIndex) = TextBoxRanking.Text
     End Sub
 
     Private Sub ButtonSave_1973_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave_1973.Click
-        Dim unnamed_1973 As New BinaryWriter(File.Open(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib", FileMode.Open))
-        Dim i As Int32
-        Dim a As Int32
-        For i = 0 To 340
-            ListBoxRanking.SetSelected(i, True)
-            For a = ListBoxRanking.SelectedIndex To ListBoxRanking.SelectedIndex
-                unnamed_1973.BaseStream.Position = TextBoxOffsetRangPOS.Text + (a * 16)
-                Dim tz = CByte(ListBoxRanking.Text)
-                unnamed_1973.Write(tz)
+        Using unnamed_1973 As New BinaryWriter(File.Open(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib", FileMode.Open))
+            Dim i As Int32
+            Dim a As Int32
+            For i = 0 To 340
+                ListBoxRanking.SetSelected(i, True)
+                For a = ListBoxRanking.SelectedIndex To ListBoxRanking.SelectedIndex
+                    unnamed_1973.BaseStream.Position = TextBoxOffsetRangPOS.Text + (a * 16)
+                    Dim tz = CByte(ListBoxRanking.Text)
+                    unnamed_1973.Write(tz)
+                Next
             Next
-        Next
 
-        unnamed_1973.Close()
+        End Using
 
         Dim myprocess As New Process()
         myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
@@ -508,14 +521,16 @@ Public Class MLRanking
         My.Computer.FileSystem.RenameFile(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib.zlib", "unnamed_1973.bin")
         My.Computer.FileSystem.DeleteFile(TextBoxPfad_1973.Text.ToString)
         My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_1973.bin", TextBoxPfad_1973.Text.ToString)
+        GroupBoxSettings.Enabled = False
+        CheckBox13.Checked = False
         MessageBox.Show("Rankings ready :-)", "Done...", MessageBoxButtons.OK)
     End Sub
 
     Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
-        ' Each DLC checkbox enables only its own save button and locks out the other checkbox.
-        ' Clearing it disables both buttons.
+        ' Each DLC checkbox enables its own save button, only while its file type is checked and
+        ' opened, and locks out the other checkbox. Clearing it disables both buttons.
         If CheckBox12.Checked = True Then
-            ButtonSave_11.Enabled = True
+            ButtonSave_11.Enabled = CheckBox11.Checked And GroupBoxSettings.Enabled
             ButtonSave_1973.Enabled = False
             CheckBox13.Enabled = False
 
@@ -530,7 +545,7 @@ Public Class MLRanking
     Private Sub CheckBox13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
         If CheckBox13.Checked = True Then
             ButtonSave_11.Enabled = False
-            ButtonSave_1973.Enabled = True
+            ButtonSave_1973.Enabled = CheckBox1973.Checked And GroupBoxSettings.Enabled
             CheckBox12.Enabled = False
 
         ElseIf CheckBox13.Checked = False Then

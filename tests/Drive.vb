@@ -24,7 +24,8 @@ Module Drive
 
     ''' <summary>
     ''' Answers the next modal dialogs in turn: a path goes into the open-file dialog's name
-    ''' box, then Open or OK is pressed ("" presses only). Returns the dialogs answered.
+    ''' box, then Open or OK is pressed ("" presses only, Nothing presses Cancel). Returns the
+    ''' dialogs answered.
     ''' </summary>
     Public Function Answer(ByVal ParamArray answers As String()) As List(Of Form)
         Dim pending As New Queue(Of String)(answers)
@@ -36,7 +37,7 @@ Module Drive
                                        answered.Add(dialog)
                                        Dim text As String = pending.Dequeue
                                        If text <> "" Then Find(Of ComboBox)(dialog, Function(c) c.Focused).Text = text
-                                       Find(Of Button)(dialog, Function(b) b.Text = "Open" OrElse b.Text = "OK").PerformClick()
+                                       Find(Of Button)(dialog, Function(b) If(text Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "OK")).PerformClick()
                                    Next
                                    If pending.Count = 0 Then timer.Dispose()
                                End Sub
@@ -54,11 +55,11 @@ Module Drive
     End Function
 
     ''' <summary>
-    ''' An EDIT.bin whose team record i is named "Team i" where i is a multiple of 4, else blank.
+    ''' An EDIT.bin whose team record i is named "Team i" where i is a multiple of 3, else blank.
     ''' </summary>
     Public Function MakeEdit() As String
         Dim data(4161721) As Byte
-        For i As Int32 = 0 To 268 Step 4
+        For i As Int32 = 0 To 268 Step 3
             Dim name As Byte() = System.Text.Encoding.UTF8.GetBytes("Team " & i)
             Array.Copy(name, 0, data, 3975036 + i * 694, name.Length)
         Next

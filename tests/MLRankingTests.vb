@@ -64,24 +64,32 @@ Public Class MLRankingTests
                             window.CheckBox1973.Checked = False
                             Assert.False(window.OpenToolStripMenuItem.Enabled)
 
+                            ' Nothing is open yet, so a DLC box enables no save.
+                            window.CheckBox1973.Checked = True
+                            window.CheckBox13.Checked = True
+                            Assert.Equal({False, False}, {window.ButtonSave_1973.Enabled, window.CheckBox12.Enabled})
+                            window.CheckBox13.Checked = False
+
+                            Open(window, window.CheckBox1973, MakeUnnamed("unnamed_1973.bin", 1918, 0))
                             window.CheckBox12.Checked = True
-                            Assert.Equal({True, False, False}, {window.ButtonSave_11.Enabled, window.ButtonSave_1973.Enabled, window.CheckBox13.Enabled})
+                            Assert.Equal({False, False, False}, {window.ButtonSave_11.Enabled, window.ButtonSave_1973.Enabled, window.CheckBox13.Enabled})
                             window.CheckBox12.Checked = False
                             window.CheckBox13.Checked = True
                             Assert.Equal({False, True, False}, {window.ButtonSave_11.Enabled, window.ButtonSave_1973.Enabled, window.CheckBox12.Enabled})
-                            window.CheckBox13.Checked = False
-                            Assert.Equal({False, False}, {window.ButtonSave_11.Enabled, window.ButtonSave_1973.Enabled})
+                            ' Another file type needs its own open.
+                            window.CheckBox1973.Checked = False
+                            Assert.Equal({False, False, False}, {window.CheckBox13.Checked, window.ButtonSave_1973.Enabled, window.GroupBoxSettings.Enabled})
                         End Using
                     End Sub)
     End Sub
 
     <Fact>
-    Public Sub OpenWithUnnamed32ListsEverySecondTeamAndTheRankings()
+    Public Sub OpenWithUnnamed32ListsEveryTeamAndTheRankings()
         OnOwnThread(Sub()
                         Using window As New MLRanking
                             Open(window, window.CheckBox11, MakeUnnamed("unnamed_32.bin", 1950, 7))
-                            Assert.Equal(135, window.ListBoxTeams.Items.Count)
-                            Assert.Equal({"Team 0", "unnamed", "Team 4", "unnamed"}, window.ListBoxTeams.Items.Cast(Of String).Take(4))
+                            Assert.Equal(269, window.ListBoxTeams.Items.Count)
+                            Assert.Equal({"Team 0", "unnamed", "unnamed", "Team 3"}, window.ListBoxTeams.Items.Cast(Of String).Take(4))
                             Assert.Equal("1950", window.TextBoxOffsetRangPOS.Text)
                             Assert.Equal("79E", window.TextBoxOffsetRangPOSHEX.Text)
                             Assert.Equal(Enumerable.Range(0, 341).Select(Function(i) CByte((i + 7) Mod 256)), window.ListBoxRanking.Items.Cast(Of Byte))
@@ -111,7 +119,30 @@ Public Class MLRankingTests
                             Open(window, window.CheckBox11, MakeUnnamed("unnamed_32.bin", 1950, 1))
                             Open(window, window.CheckBox11, MakeUnnamed("unnamed_32.bin", 1950, 50))
                             Assert.Equal(CByte(50), window.ListBoxRanking.Items(0))
-                            Assert.Equal(135, window.ListBoxTeams.Items.Count)
+                            Assert.Equal(269, window.ListBoxTeams.Items.Count)
+                        End Using
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancellingAnOpenDialogLeavesNothingToEditOrSave()
+        OnOwnThread(Sub()
+                        Using window As New MLRanking
+                            Open(window, window.CheckBox11, MakeUnnamed("unnamed_32.bin", 1950, 0))
+                            window.CheckBox12.Checked = True
+                            Answer(MakeEdit(), Nothing)
+                            window.OpenToolStripMenuItem.PerformClick()
+                            window.ListBoxTeams.SelectedIndex = 3
+                            window.ButtonAccept.PerformClick()
+                            Assert.Equal({False, False}, {window.ButtonSave_11.Enabled, window.GroupBoxSettings.Enabled})
+                        End Using
+                        Using window As New MLRanking
+                            window.Show()
+                            window.CheckBox11.Checked = True
+                            Answer(Nothing, Nothing)
+                            window.OpenToolStripMenuItem.PerformClick()
+                            Assert.Equal({0, 0}, {window.ListBoxTeams.Items.Count, window.ListBoxRanking.Items.Count})
+                            Assert.False(window.GroupBoxSettings.Enabled)
                         End Using
                     End Sub)
     End Sub
@@ -150,6 +181,8 @@ Public Class MLRankingTests
                             Dim answered = Answer("")
                             save(window).PerformClick()
                             Assert.Equal("Done...", Assert.Single(answered).Text)
+                            ' The save used up the temp copy, so saving again needs a new open.
+                            Assert.False(save(window).Enabled)
                             Using unpacked As New MemoryStream, input As New InflaterInputStream(File.OpenRead(picked))
                                 input.CopyTo(unpacked)
                                 saved = unpacked.ToArray
