@@ -192,9 +192,9 @@ Public Class MLRanking
                 ' BlockCopy throw.
                 System.Buffer.BlockCopy(playerArray, 3975036 + i * 694, Verein, 0, 694)
 
-                Dim ß As New PESLib.Player.Player(Verein)
+                Dim Team As New PESLib.Player.Player(Verein)
 
-                Dim Name As New PESLib.Player.PlayerName(ß)
+                Dim Name As New PESLib.Player.PlayerName(Team)
 
                 If Name.Name = "" Then
                     ListBoxTeams.Items.Add("unnamed")
@@ -312,14 +312,14 @@ Public Class MLRanking
                 End If
                 My.Computer.FileSystem.CopyFile(TextBoxPfad_1973.Text.ToString, Application.StartupPath & "/temp/unnamed_1973.bin")
 
-                Dim Myprocess As New Process()
-                Myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
-                Myprocess.StartInfo.FileName = "zlibtool.exe"
-                Myprocess.StartInfo.Arguments = "unnamed_1973.bin -d"
-                Myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
-                Myprocess.Start()
-                Myprocess.WaitForExit()
-                Myprocess.Close()
+                Dim myprocess As New Process()
+                myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
+                myprocess.StartInfo.FileName = "zlibtool.exe"
+                myprocess.StartInfo.Arguments = "unnamed_1973.bin -d"
+                myprocess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
+                myprocess.Start()
+                myprocess.WaitForExit()
+                myprocess.Close()
 
                 '################################################################################################################################################################
                 Dim unnamed_1973 As New BinaryReader(File.Open(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib", FileMode.Open))
