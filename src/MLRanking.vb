@@ -179,9 +179,7 @@ Public Class MLRanking
         If open.ShowDialog = Windows.Forms.DialogResult.OK Then
             ListBoxRanking.Items.Clear()
             ListBoxTeams.Items.Clear()
-            Dim Pfad As String
-            Pfad = open.FileName
-            textboxPfad_PES2010_OF.Text = Pfad
+            textboxPfad_PES2010_OF.Text = open.FileName
             playerArray = File.ReadAllBytes(textboxPfad_PES2010_OF.Text)
             Dim i As Int32
             For i = 0 To 268
@@ -222,9 +220,7 @@ Public Class MLRanking
             open2.FileName = "unnamed_32.bin"
             open2.Title = "Datei Öffnen"
             If open2.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim Pfad As String
-                Pfad = open2.FileName
-                TextBoxPfad_11.Text = Pfad
+                TextBoxPfad_11.Text = open2.FileName
 
                 ' CopyFile below does not overwrite, so a copy left from an earlier run has to go
                 ' first. The .unzlib file is only checked when the .bin copy exists.
@@ -235,7 +231,7 @@ Public Class MLRanking
                         My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_32.bin.unzlib")
                     End If
                 End If
-                My.Computer.FileSystem.CopyFile(TextBoxPfad_11.Text.ToString, Application.StartupPath & "/temp/unnamed_32.bin")
+                My.Computer.FileSystem.CopyFile(TextBoxPfad_11.Text, Application.StartupPath & "/temp/unnamed_32.bin")
 
                 Dim myprocess As New Process()
                 myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
@@ -264,7 +260,7 @@ Public Class MLRanking
                 ' to it for unnamed_32. For example, bytes 16, 2, 0 give 16 + 512 + 0 + 1422 =
                 ' 1950. The TextBox strings are converted to numbers here by late binding.
                 TextBoxOffsetRangPOS.Text = (TextBoxOffset14.Text + 256 * TextBoxOffset15.Text + 65536 * TextBoxOffset16.Text) + 1422
-                TextBoxOffsetRangPOSHEX.Text = Decimal2Hex(TextBoxOffsetRangPOS.Text).ToString
+                TextBoxOffsetRangPOSHEX.Text = Decimal2Hex(TextBoxOffsetRangPOS.Text)
 
                 Dim i As Int32
                 ' 341 ranking bytes are read, from entry 0 to entry 340.
@@ -298,9 +294,7 @@ Public Class MLRanking
             open3.FileName = "unnamed_1973.bin"
             open3.Title = "Datei Öffnen"
             If open3.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim Pfad As String
-                Pfad = open3.FileName
-                TextBoxPfad_1973.Text = Pfad
+                TextBoxPfad_1973.Text = open3.FileName
 
 
                 If My.Computer.FileSystem.FileExists(Application.StartupPath & "/temp/unnamed_1973.bin") = True Then
@@ -310,7 +304,7 @@ Public Class MLRanking
                         My.Computer.FileSystem.DeleteFile(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib")
                     End If
                 End If
-                My.Computer.FileSystem.CopyFile(TextBoxPfad_1973.Text.ToString, Application.StartupPath & "/temp/unnamed_1973.bin")
+                My.Computer.FileSystem.CopyFile(TextBoxPfad_1973.Text, Application.StartupPath & "/temp/unnamed_1973.bin")
 
                 Dim myprocess As New Process()
                 myprocess.StartInfo.WorkingDirectory = Application.StartupPath & "/temp/"
@@ -336,7 +330,7 @@ Public Class MLRanking
                 ' Same 24-bit little-endian read as for unnamed_32, but the added constant is
                 ' 1390. For example, bytes 16, 2, 0 give 528 + 1390 = 1918.
                 TextBoxOffsetRangPOS.Text = (TextBoxOffset14.Text + 256 * TextBoxOffset15.Text + 65536 * TextBoxOffset16.Text) + 1390
-                TextBoxOffsetRangPOSHEX.Text = Decimal2Hex(TextBoxOffsetRangPOS.Text).ToString
+                TextBoxOffsetRangPOSHEX.Text = Decimal2Hex(TextBoxOffsetRangPOS.Text)
 
                 Dim i As Int32
                 For i = 0 To 340
@@ -451,8 +445,7 @@ Public Class MLRanking
                     ' CByte throws if the text is not a number or lies outside 0 to 255.
                     ' TextBoxRanking allows three characters, so a value such as 300 is accepted at
                     ' first and only fails here.
-                    Dim tz = CByte(ListBoxRanking.Text)
-                    unnamed_32.Write(tz)
+                    unnamed_32.Write(CByte(ListBoxRanking.Text))
                 Next
             Next
 
@@ -476,8 +469,8 @@ Public Class MLRanking
         My.Computer.FileSystem.RenameFile(Application.StartupPath & "/temp/unnamed_32.bin.unzlib.zlib", "unnamed_32.bin")
         ' MoveFile does not overwrite, so the selected original is deleted before the packed copy
         ' is moved into its place.
-        My.Computer.FileSystem.DeleteFile(TextBoxPfad_11.Text.ToString)
-        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_32.bin", TextBoxPfad_11.Text.ToString)
+        My.Computer.FileSystem.DeleteFile(TextBoxPfad_11.Text)
+        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_32.bin", TextBoxPfad_11.Text)
         ' The temp copy is used up, so a further save needs a new open.
         GroupBoxSettings.Enabled = False
         CheckBox12.Checked = False
@@ -498,8 +491,7 @@ Public Class MLRanking
                 ListBoxRanking.SetSelected(i, True)
                 For a = ListBoxRanking.SelectedIndex To ListBoxRanking.SelectedIndex
                     unnamed_1973.BaseStream.Position = TextBoxOffsetRangPOS.Text + (a * 16)
-                    Dim tz = CByte(ListBoxRanking.Text)
-                    unnamed_1973.Write(tz)
+                    unnamed_1973.Write(CByte(ListBoxRanking.Text))
                 Next
             Next
 
@@ -519,8 +511,8 @@ Public Class MLRanking
         ' Same order as for unnamed_32: clear the temp inputs, rename the packed output, delete
         ' the original, then move.
         My.Computer.FileSystem.RenameFile(Application.StartupPath & "/temp/unnamed_1973.bin.unzlib.zlib", "unnamed_1973.bin")
-        My.Computer.FileSystem.DeleteFile(TextBoxPfad_1973.Text.ToString)
-        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_1973.bin", TextBoxPfad_1973.Text.ToString)
+        My.Computer.FileSystem.DeleteFile(TextBoxPfad_1973.Text)
+        My.Computer.FileSystem.MoveFile(Application.StartupPath & "/temp/unnamed_1973.bin", TextBoxPfad_1973.Text)
         GroupBoxSettings.Enabled = False
         CheckBox13.Checked = False
         MessageBox.Show("Rankings ready :-)", "Done...", MessageBoxButtons.OK)
